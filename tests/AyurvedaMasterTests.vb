@@ -58,6 +58,8 @@ Public Class AyurvedaMasterTests
     Public Sub ChosenOutletStaysUntilAnotherIsChosen()
         Dim page = SignIn("asha", "asha nair")
         Assert.Contains(">--Select--</span>", page)
+        Assert.Contains("<div id=""DivOutLet"" style=""display: none;"">", page)
+        Assert.Matches("<select name=""ctl00\$DdlOutLet"" onchange=""[^""]*__doPostBack", page)
         Assert.Matches("<option value=""0"">--Select--</option>\s*<option value=""AV01"">Ayurveda OPD</option>\s*<option value=""AV02"">Panchakarma Unit</option>\s*<option value=""AV03"">Ayurveda Pharmacy</option>\s*</select>", page)
         For Each code In {"AV02", "0"}
             page = ChooseOutlet(page, code)
